@@ -30,34 +30,44 @@ Public Class Form1
             End If
         Next
     End Sub
-    Private Sub NOFlashDe()
-        On Error Resume Next
+    Private Function NOFlashDe() As Boolean
+        On Error GoTo Yazilamadi
         'Açık ise 131473, kapalı ise 1024
         Dim key As RegistryKey = Registry.ClassesRoot.CreateSubKey("CLSID\{D27CDB6E-AE6D-11cf-96B8-444553540000}\MiscStatus\1")
         key.SetValue("", "1024")
         key.SetValue("Backup", "131473")
-    End Sub
-    Private Sub yesFlash()
-        On Error Resume Next
+        key.Close()
+        Return True
+Yazilamadi:
+        MessageBox.Show(Err.Description, "Ags Flash Control")
+    End Function
+    Private Function yesFlash() As Boolean
+        On Error GoTo Yazilamadi
         Dim key As RegistryKey = Registry.ClassesRoot.CreateSubKey("CLSID\{D27CDB6E-AE6D-11cf-96B8-444553540000}\MiscStatus\1")
         key.SetValue("", "131473")
         key.SetValue("Backup", "1024")
-    End Sub
-    Private Sub Kapatildi()
+        key.Close()
+        Return True
+Yazilamadi:
+        MessageBox.Show(Err.Description, "Ags Flash Control")
+    End Function
+    Private Function Kapatildi() As Boolean
         On Error Resume Next
-        ' The registry is written before the panel and title change.
-        NOFlashDe()
+        ' The registry is written before the panel and title change, and they change only if it is written.
+        If Not NOFlashDe() Then Return False
         PanelOlcBic()
         Panel1.Visible = True
         Me.Text = "Ags Flash Control- Disabled"
-    End Sub
-    Private Sub Acildi()
+        Return True
+    End Function
+    Private Function Acildi() As Boolean
         On Error Resume Next
-        yesFlash()
+        If Not yesFlash() Then Return False
         PanelOlcBic()
         Panel2.Visible = True
         Me.Text = "Ags Flash Control- Enabled"
-    End Sub
+        Return True
+    End Function
     Private Sub YardimAc()
         On Error Resume Next
         PanelOlcBic()
@@ -69,19 +79,23 @@ Public Class Form1
     End Sub
     Private Sub Dugme1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dugme1.Click
         On Error Resume Next
-        Acildi()
+        If Not Acildi() Then Exit Sub
         Dim ikona As New Icon(Application.StartupPath & "\" & "yes.ico")
-        ' This path and the Disable button also change the tray icon and text. The menu items do
-        ' not.
+        ' This path and the Disable button also change the tray icon and text, and so do the menu
+        ' items, which call them. The icon that is replaced is disposed, unless it is the form's own.
+        Dim eski As Icon = App.AgsNotifIcon.Icon
         App.AgsNotifIcon.Icon = ikona
+        If eski IsNot Me.Icon Then eski.Dispose()
         App.AgsNotifIcon.Text = "Ags Flash On"
     End Sub
 
     Private Sub Dugme2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dugme2.Click
         On Error Resume Next
-        Kapatildi()
+        If Not Kapatildi() Then Exit Sub
         Dim ikona2 As New Icon(Application.StartupPath & "\" & "AgsSyst.ico")
+        Dim eski As Icon = App.AgsNotifIcon.Icon
         App.AgsNotifIcon.Icon = ikona2
+        If eski IsNot Me.Icon Then eski.Dispose()
         App.AgsNotifIcon.Text = "Ags Flash Off"
     End Sub
 
@@ -125,13 +139,13 @@ Public Class Form1
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         On Error Resume Next
         mENULERE()
-        Acildi()
+        Dugme1_Click(sender, e)
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         On Error Resume Next
         mENULERE()
-        Kapatildi()
+        Dugme2_Click(sender, e)
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click

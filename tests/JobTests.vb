@@ -13,7 +13,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub OnButtonEnablesFlashAndSetsTrayIcon()
+    Public Sub OnButtonEnablesFlashAndSetsTrayIconOrReportsAFailedWrite()
         RunProgram(Sub(form)
                        Dim startIcon = App.AgsNotifIcon.Icon
                        form.Dugme1.PerformClick()
@@ -21,11 +21,14 @@ Public Class JobTests
                        Assert.NotNull(App.AgsNotifIcon.Icon)
                        Assert.NotSame(startIcon, App.AgsNotifIcon.Icon)
                        Assert.Equal("Ags Flash On", App.AgsNotifIcon.Text)
+                       form.Dugme3.PerformClick()
+                       Assert.Equal("Ags Flash Control", ClickWhileFlashKeyUnwritable(form.Dugme1))
+                       AssertState(form, Nothing, Nothing, form.Panel3, "Ags Flash Control- Help")
                    End Sub)
     End Sub
 
     <Fact>
-    Public Sub OffButtonDisablesFlashAndSetsTrayIcon()
+    Public Sub OffButtonDisablesFlashAndSetsTrayIconOrReportsAFailedWrite()
         RunProgram(Sub(form)
                        Dim startIcon = App.AgsNotifIcon.Icon
                        form.Dugme2.PerformClick()
@@ -33,6 +36,10 @@ Public Class JobTests
                        Assert.NotNull(App.AgsNotifIcon.Icon)
                        Assert.NotSame(startIcon, App.AgsNotifIcon.Icon)
                        Assert.Equal("Ags Flash Off", App.AgsNotifIcon.Text)
+                       form.Dugme1.PerformClick()
+                       Assert.Equal("Ags Flash Control", ClickWhileFlashKeyUnwritable(form.Dugme2))
+                       AssertState(form, Nothing, Nothing, form.Panel2, "Ags Flash Control- Enabled")
+                       Assert.Equal("Ags Flash On", App.AgsNotifIcon.Text)
                    End Sub)
     End Sub
 
@@ -52,16 +59,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub TrayDisableAndEnableSwitchFlashButLeaveTrayIcon()
+    Public Sub TrayDisableAndEnableSwitchFlashAndTrayText()
         RunProgram(Sub(form)
-                       Dim startIcon = App.AgsNotifIcon.Icon
-                       Dim startText = App.AgsNotifIcon.Text
                        TrayItem("Disable").PerformClick()
                        AssertState(form, "1024", "131473", form.Panel1, "Ags Flash Control- Disabled")
+                       Assert.Equal("Ags Flash Off", App.AgsNotifIcon.Text)
                        TrayItem("Enable").PerformClick()
                        AssertState(form, "131473", "1024", form.Panel2, "Ags Flash Control- Enabled")
-                       Assert.Same(startIcon, App.AgsNotifIcon.Icon)
-                       Assert.Equal(startText, App.AgsNotifIcon.Text)
+                       Assert.Equal("Ags Flash On", App.AgsNotifIcon.Text)
                    End Sub)
     End Sub
 

@@ -43,6 +43,31 @@ Module Program
             .Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
+    ''' <summary>
+    ''' Clicks the button while Mono cannot save the Flash key's values (a folder stands where its
+    ''' file goes), closes the message box that follows and returns its caption.
+    ''' </summary>
+    Public Function ClickWhileFlashKeyUnwritable(ByVal button As Button) As String
+        Dim values = Path.Combine(Opened & ".registry", "ClassesRoot", "clsid", "{d27cdb6e-ae6d-11cf-96b8-444553540000}", "miscstatus", "1", "values.xml")
+        File.Delete(values)
+        Directory.CreateDirectory(values)
+        Dim caption As String = Nothing
+        Dim idle As EventHandler = Sub(sender, e)
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not TypeOf f Is Form1).ToList()
+                                           caption = box.Text
+                                           box.Close()
+                                       Next
+                                   End Sub
+        AddHandler Application.Idle, idle
+        Try
+            button.PerformClick()
+        Finally
+            RemoveHandler Application.Idle, idle
+            Directory.Delete(values)
+        End Try
+        Return caption
+    End Function
+
     ''' <summary>Checks the Flash key's values, the one panel shown and the title.</summary>
     Public Sub AssertState(ByVal form As Form1, ByVal flash As String, ByVal backup As String, ByVal panel As Panel, ByVal title As String)
         If flash IsNot Nothing Then
