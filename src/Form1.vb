@@ -126,7 +126,7 @@ Yazilamadi:
         ' current state.
         Panel4.Visible = True
     End Sub
-    Private Sub mENULERE()
+    Private Sub Menulere()
         On Error Resume Next
         ' Brings the form back from the tray, undoing the taskbar hiding done in Form1_Resize.
         Me.Visible = True
@@ -138,19 +138,19 @@ Yazilamadi:
     End Sub
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         On Error Resume Next
-        mENULERE()
+        Menulere()
         Dugme1_Click(sender, e)
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         On Error Resume Next
-        mENULERE()
+        Menulere()
         Dugme2_Click(sender, e)
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
         On Error Resume Next
-        mENULERE()
+        Menulere()
         YardimAc()
     End Sub
 
